@@ -722,3 +722,133 @@ Public Class ClockDataSet
         End Property
     End Class
 End Class
+
+Namespace ClockDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class QueryCFTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As OleDbDataAdapter
+        
+        Private _connection As OleDbConnection
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me._adapter = New OleDbDataAdapter
+                    Me._adapter.SelectCommand = New OleDbCommand
+                    Me._adapter.SelectCommand.Connection = Me.Connection
+                    Me._adapter.SelectCommand.CommandText = "SELECT Progressivo, Giorno, Mese, Anno, Nome, Flag FROM QueryCF"
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New OleDbConnection
+                    Me._connection.ConnectionString = Global.ClockPIC.My.MySettings.Default.ClockConnectionString
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me._adapter) Is Nothing) Then
+                    Me._adapter.SelectCommand.Connection = value
+                End If
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As ClockDataSet.QueryCFDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+    
+    '''<summary>
+    '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _updateOrder As UpdateOrderOption
+        
+        Private _backupDataSetBeforeUpdate As Boolean
+        
+        Private _connection As OleDbConnection
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UpdateOrder() As UpdateOrderOption
+            Get
+                Return Me._updateOrder
+            End Get
+            Set
+                Me._updateOrder = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+            Get
+                Return Me._backupDataSetBeforeUpdate
+            End Get
+            Set
+                Me._backupDataSetBeforeUpdate = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public Property Connection() As OleDbConnection
+            Get
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+            End Set
+        End Property
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+            
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace

@@ -748,7 +748,7 @@ Partial Class frmClock
         Me.btAggiornaRecord.Text = "Aggiorna Record"
         Me.btAggiornaRecord.UseVisualStyleBackColor = True
         'FlagCheckBox
-        Me.FlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QueryCFBindingSource, "Flag", True))
+        Me.FlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QueryCFBindingSource, "Flag", True))
         Me.FlagCheckBox.Location = New System.Drawing.Point(506, 406)
         Me.FlagCheckBox.Name = "FlagCheckBox"
         Me.FlagCheckBox.Size = New System.Drawing.Size(104, 24)
