@@ -656,7 +656,7 @@ Public Class frmClock
             GiornoTextBox.Refresh()
             MeseTextBox.Text = datiSveglie(2)
             MeseTextBox.Refresh()
-            AnnoTextBox.Text = datiSveglie(3) & datiSveglie(4)
+            AnnoTextBox.Text = datiSveglie(3) * 256 + datiSveglie(4)
             AnnoTextBox.Refresh()
             FlagCheckBox.Checked = datiSveglie(5)
             FlagCheckBox.Refresh()

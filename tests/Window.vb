@@ -29,7 +29,7 @@ Public Class Window
     Public Sub Type(ByVal field As TextBox, ByVal text As String, Optional ByVal nextField As Control = Nothing)
         field.Focus()
         field.Text = text
-        If nextField Is Nothing Then nextField = Form.txCheck
+        If nextField Is Nothing Then nextField = Form.cbLingua
         nextField.Focus()
         Application.DoEvents()
     End Sub
@@ -40,9 +40,22 @@ Public Class Window
         Application.DoEvents()
     End Sub
 
+    ' Selects a record of the birthday list, edits it and saves it with "Aggiorna Record".
+    Public Sub EditRecord(ByVal index As Integer, ByVal day As String, ByVal month As String, ByVal year As String, ByVal name As String, ByVal flag As Boolean)
+        Form.Tab1.SelectedTab = Form.tabCF
+        Form.DataGridView1.CurrentCell = Form.DataGridView1(0, index)
+        Application.DoEvents()
+        Type(Form.GiornoTextBox, day, Form.MeseTextBox)
+        Type(Form.MeseTextBox, month, Form.AnnoTextBox)
+        Type(Form.AnnoTextBox, year, Form.NomeTextBox)
+        Type(Form.NomeTextBox, name, Form.FlagCheckBox)
+        Form.FlagCheckBox.Checked = flag
+        Click(Form.btAggiornaRecord)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
-        Answerer.Dispose()
         Form.Close()
         Form.Dispose()
+        Answerer.Dispose()
     End Sub
 End Class

@@ -46,15 +46,7 @@ Public Class WindowTests
     Public Sub RecordEditIsSavedInTheDatabase()
         Using window As New Window()
             Dim form As frmClock = window.Form
-            form.Tab1.SelectedTab = form.tabCF
-            form.DataGridView1.CurrentCell = form.DataGridView1(0, 4)
-            Application.DoEvents()
-            window.Type(form.GiornoTextBox, "12", form.MeseTextBox)
-            window.Type(form.MeseTextBox, "3", form.AnnoTextBox)
-            window.Type(form.AnnoTextBox, "1985", form.NomeTextBox)
-            window.Type(form.NomeTextBox, "Mario Rossi", form.FlagCheckBox)
-            form.FlagCheckBox.Checked = True
-            window.Click(form.btAggiornaRecord)
+            window.EditRecord(4, "12", "3", "1985", "Mario Rossi", True)
 
             Dim stored As New ClockDataSet.QueryCFDataTable()
             form.QueryCFTableAdapter.Fill(stored)
