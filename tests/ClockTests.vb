@@ -117,7 +117,7 @@ Public Class ClockTests
             ChooseClockPort(form)
             window.EditRecord(9, "25", "12", "1999", "Natale", False)
             ' The last record, which the fields still show when the upload ends.
-            window.EditRecord(254, "12", "3", "1985", "Mario Rossi", True)
+            window.EditRecord(254, "12", "3", "1985", "Anna Verdi", True)
             Dim editing() As Control = {form.btAggiornaRecord, form.btAggiornaCF, form.GiornoTextBox, form.MeseTextBox, form.AnnoTextBox, form.NomeTextBox, form.FlagCheckBox}
             Dim locks As New List(Of String)
             For Each c As Control In editing
@@ -125,9 +125,9 @@ Public Class ClockTests
             Next
             window.Click(form.btAggiornaCF)
             Assert.NotNull(line.WaitFor("F: ricevuti 255 record"))
-            Assert.Equal("F: record 10, 25/12/1999, flag 0, nome ""Natale              """, line.WaitFor("F: record 10,"))
-            Assert.Equal("F: record 255, 12/3/1985, flag 1, nome ""Mario Rossi         """, line.WaitFor("F: record 255,"))
-            Assert.Equal(editing.Select(Function(c) c.Name & " False").Concat(editing.Select(Function(c) c.Name & " True")), locks.Take(14))
+            Assert.Equal("F: record 10, 25/12/1999, flag 0, nome """ & "Natale".PadRight(20) & """", line.WaitFor("F: record 10,"))
+            Assert.Equal("F: record 255, 12/3/1985, flag 1, nome """ & "Anna Verdi".PadRight(20) & """", line.WaitFor("F: record 255,"))
+            Assert.Equal(editing.Select(Function(c) c.Name & " False").Concat(editing.Select(Function(c) c.Name & " True")), locks.Take(editing.Length * 2))
             Assert.Equal("1985", form.AnnoTextBox.Text)
             Assert.Equal({"Trasmissione USB: Trasmissione completata correttamente."}, window.Messages)
         End Using

@@ -46,15 +46,15 @@ Public Class WindowTests
     Public Sub RecordEditIsSavedInTheDatabase()
         Using window As New Window()
             Dim form As frmClock = window.Form
-            window.EditRecord(4, "12", "3", "1985", "Mario Rossi", True)
+            window.EditRecord(4, "12", "3", "1985", "Anna Verdi", True)
 
             Dim stored As New ClockDataSet.QueryCFDataTable()
             form.QueryCFTableAdapter.Fill(stored)
             Dim row As ClockDataSet.QueryCFRow = stored(4)
-            Assert.Equal({"5", "12", "3", "1985", "Mario Rossi", "True"}, {CStr(row.Progressivo), CStr(row.Giorno), CStr(row.Mese), CStr(row.Anno), row.Nome, CStr(row.Flag)})
+            Assert.Equal({"5", "12", "3", "1985", "Anna Verdi", "True"}, {CStr(row.Progressivo), CStr(row.Giorno), CStr(row.Mese), CStr(row.Anno), row.Nome, CStr(row.Flag)})
             Assert.Equal("", stored(3).Nome)
             form.QueryCFTableAdapter.Fill(form.ClockDataSet.QueryCF)
-            Assert.Equal("Mario Rossi", form.DataGridView1(4, 4).Value)
+            Assert.Equal("Anna Verdi", form.DataGridView1(4, 4).Value)
             Assert.Empty(window.Messages)
         End Using
     End Sub
