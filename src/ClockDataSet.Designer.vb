@@ -759,7 +759,7 @@ Namespace ClockDataSetTableAdapters
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Property Connection() As OleDbConnection
+        Friend ReadOnly Property Connection() As OleDbConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me._connection = New OleDbConnection
@@ -767,12 +767,6 @@ Namespace ClockDataSetTableAdapters
                 End If
                 Return Me._connection
             End Get
-            Set
-                Me._connection = value
-                If (Not (Me._adapter) Is Nothing) Then
-                    Me._adapter.SelectCommand.Connection = value
-                End If
-            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
