@@ -122,6 +122,8 @@ Public Class frmClock
         End If
 
         Dim NomePorta As String = Nothing
+        ' With no port listed, the port keeps its own default name.
+        SerialePortName = SerialPort1.PortName
         ' The loop variable is declared outside the loop, so it keeps the last name listed, which
         ' becomes the default port.
         For Each NomePorta In My.Computer.Ports.SerialPortNames
@@ -172,9 +174,9 @@ Public Class frmClock
             txSV1ore.Text = "00"
             Exit Sub
         End If
-        ' The accepted range is 0 to 23. An out-of-range value is replaced with "00" and focus
-        ' returns to the field. A single digit is then padded to two.
-        If CInt(txSV1ore.Text) < 0 Or CInt(txSV1ore.Text) > 23 Then
+        ' The accepted range is 0 to 23. A value that is out of range or not a number is replaced
+        ' with "00" and focus returns to the field. A single digit is then padded to two.
+        If Not IsNumeric(txSV1ore.Text) OrElse CInt(txSV1ore.Text) < 0 OrElse CInt(txSV1ore.Text) > 23 Then
             MsgBox("Valore: " & txSV1ore.Text & vbCrLf & "Il valore deve essere compreso tra 0 e 23", MsgBoxStyle.OkOnly, "Errore Ore Sveglia 1")
             txSV1ore.Text = "00"
             txSV1ore.Focus()
@@ -189,7 +191,7 @@ Public Class frmClock
             txSV2ore.Text = "00"
             Exit Sub
         End If
-        If CInt(txSV2ore.Text) < 0 Or CInt(txSV2ore.Text) > 23 Then
+        If Not IsNumeric(txSV2ore.Text) OrElse CInt(txSV2ore.Text) < 0 OrElse CInt(txSV2ore.Text) > 23 Then
             MsgBox("Valore: " & txSV2ore.Text & vbCrLf & "Il valore deve essere compreso tra 0 e 23", MsgBoxStyle.OkOnly, "Errore Ore Sveglia 2")
             txSV2ore.Text = "00"
             txSV2ore.Focus()
@@ -204,7 +206,7 @@ Public Class frmClock
             txSV3ore.Text = "00"
             Exit Sub
         End If
-        If CInt(txSV3ore.Text) < 0 Or CInt(txSV3ore.Text) > 23 Then
+        If Not IsNumeric(txSV3ore.Text) OrElse CInt(txSV3ore.Text) < 0 OrElse CInt(txSV3ore.Text) > 23 Then
             MsgBox("Valore: " & txSV3ore.Text & vbCrLf & "Il valore deve essere compreso tra 0 e 23", MsgBoxStyle.OkOnly, "Errore Ore Sveglia 3")
             txSV3ore.Text = "00"
             txSV3ore.Focus()
@@ -219,7 +221,7 @@ Public Class frmClock
             txSV1min.Text = "00"
             Exit Sub
         End If
-        If CInt(txSV1min.Text) < 0 Or CInt(txSV1min.Text) > 59 Then
+        If Not IsNumeric(txSV1min.Text) OrElse CInt(txSV1min.Text) < 0 OrElse CInt(txSV1min.Text) > 59 Then
             MsgBox("Valore: " & txSV1min.Text & vbCrLf & "Il valore deve essere compreso tra 0 e 59", MsgBoxStyle.OkOnly, "Errore Minuti Sveglia 1")
             txSV1min.Text = "00"
             txSV1min.Focus()
@@ -234,7 +236,7 @@ Public Class frmClock
             txSV2min.Text = "00"
             Exit Sub
         End If
-        If CInt(txSV2min.Text) < 0 Or CInt(txSV2min.Text) > 59 Then
+        If Not IsNumeric(txSV2min.Text) OrElse CInt(txSV2min.Text) < 0 OrElse CInt(txSV2min.Text) > 59 Then
             MsgBox("Valore: " & txSV2min.Text & vbCrLf & "Il valore deve essere compreso tra 0 e 59", MsgBoxStyle.OkOnly, "Errore Minuti Sveglia 2")
             txSV2min.Text = "00"
             txSV2min.Focus()
@@ -249,7 +251,7 @@ Public Class frmClock
             txSV3min.Text = "00"
             Exit Sub
         End If
-        If CInt(txSV3min.Text) < 0 Or CInt(txSV3min.Text) > 59 Then
+        If Not IsNumeric(txSV3min.Text) OrElse CInt(txSV3min.Text) < 0 OrElse CInt(txSV3min.Text) > 59 Then
             MsgBox("Valore: " & txSV3min.Text & vbCrLf & "Il valore deve essere compreso tra 0 e 59", MsgBoxStyle.OkOnly, "Errore Minuti Sveglia 3")
             txSV3min.Text = "00"
             txSV3min.Focus()
@@ -267,6 +269,7 @@ Public Class frmClock
             SerialPort1.Open()
         Catch ex As Exception
             MsgBox(Err().Description)
+            Exit Sub
         Finally
             If Not (SerialPort1.IsOpen) Then
                 MsgBox("La porta seriale " & SerialPort1.PortName & " Non può essere aperta!", vbExclamation, "Errore")
@@ -366,6 +369,7 @@ Public Class frmClock
             SerialPort1.Open()
         Catch ex As Exception
             MsgBox(Err().Description)
+            Exit Sub
         Finally
             If Not (SerialPort1.IsOpen) Then
                 MsgBox("La porta seriale " & SerialPort1.PortName & " Non può essere aperta!", vbExclamation, "Errore")
@@ -412,6 +416,7 @@ Public Class frmClock
             SerialPort1.Open()
         Catch ex As Exception
             MsgBox(Err().Description)
+            Exit Sub
         Finally
             If Not (SerialPort1.IsOpen) Then
                 MsgBox("La porta seriale " & SerialPort1.PortName & " Non può essere aperta!", vbExclamation, "Errore")
@@ -477,6 +482,7 @@ Public Class frmClock
             SerialPort1.Open()
         Catch ex As Exception
             MsgBox(Err().Description)
+            Exit Sub
         Finally
             If Not (SerialPort1.IsOpen) Then
                 MsgBox("La porta seriale " & SerialPort1.PortName & " Non può essere aperta!", vbExclamation, "Errore")
@@ -567,6 +573,7 @@ Public Class frmClock
             SerialPort1.Open()
         Catch ex As Exception
             MsgBox(Err().Description)
+            Exit Sub
         Finally
             If Not (SerialPort1.IsOpen) Then
                 MsgBox("La porta seriale " & SerialPort1.PortName & " Non può essere aperta!", vbExclamation, "Errore")
@@ -731,7 +738,7 @@ Public Class frmClock
             txMin.Text = "0"
             Exit Sub
         End If
-        If CInt(txMin.Text) < 0 Or CInt(txMin.Text) > 124 Then
+        If Not IsNumeric(txMin.Text) OrElse CInt(txMin.Text) < 0 OrElse CInt(txMin.Text) > 124 Then
             MsgBox("Valore: " & txMin.Text & vbCrLf & "Il valore deve essere compreso tra 0 e 124", MsgBoxStyle.OkOnly, "Errore Valore Illuminazione")
             txMin.Text = "0"
             txMin.Focus()
@@ -751,7 +758,7 @@ Public Class frmClock
             txMax.Text = "0"
             Exit Sub
         End If
-        If CInt(txMax.Text) < 0 Or CInt(txMax.Text) > 124 Then
+        If Not IsNumeric(txMax.Text) OrElse CInt(txMax.Text) < 0 OrElse CInt(txMax.Text) > 124 Then
             MsgBox("Valore: " & txMax.Text & vbCrLf & "Il valore deve essere compreso tra 0 e 124", MsgBoxStyle.OkOnly, "Errore Valore Illuminazione")
             txMax.Text = "0"
             txMax.Focus()
@@ -784,7 +791,7 @@ Public Class frmClock
             Exit Sub
         End If
         ' Cursor position accepts 1 to 16; empty falls back to 16, the load default.
-        If CInt(txCurpos.Text) < 1 Or CInt(txCurpos.Text) > 16 Then
+        If Not IsNumeric(txCurpos.Text) OrElse CInt(txCurpos.Text) < 1 OrElse CInt(txCurpos.Text) > 16 Then
             MsgBox("Valore: " & txCurpos.Text & vbCrLf & "Il valore deve essere compreso tra 1 e 16", MsgBoxStyle.OkOnly, "Errore Posizione Cursore")
             txCurpos.Text = "16"
             txCurpos.Focus()

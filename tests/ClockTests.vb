@@ -66,6 +66,20 @@ Public Class ClockTests
     End Sub
 
     <Fact>
+    Public Sub NonNumericSettingsAreRefusedAndReset()
+        Using window As New Window()
+            Dim form As frmClock = window.Form
+            Dim fields() As TextBox = {form.txSV1ore, form.txSV1min, form.txSV2ore, form.txSV2min, form.txSV3ore, form.txSV3min, form.txMin, form.txMax, form.txCurpos}
+            For Each field As TextBox In fields
+                window.Type(field, "x")
+            Next
+            Assert.Equal({"00", "00", "00", "00", "00", "00", "0", "0", "16"}, fields.Select(Function(f) f.Text))
+            Assert.Equal(fields.Length, window.Messages.Where(Function(m) m.Contains(": Valore: x" & vbCrLf)).Count)
+            Assert.Equal(fields.Length, window.Messages.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SendsTheSettings()
         Using line As New ClockLine(Port, True), window As New Window()
             ChooseClockPort(window.Form)
@@ -130,6 +144,24 @@ Public Class ClockTests
             Assert.Equal(editing.Select(Function(c) c.Name & " False").Concat(editing.Select(Function(c) c.Name & " True")), locks.Take(editing.Length * 2))
             Assert.Equal("1985", form.AnnoTextBox.Text)
             Assert.Equal({"Trasmissione USB: Trasmissione completata correttamente."}, window.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PortThatCannotBeOpenedStopsEachExchange()
+        Dim line As New ClockLine(Port, False)
+        Using window As New Window()
+            Dim form As frmClock = window.Form
+            ChooseClockPort(form)
+            line.Dispose()
+            For Each button As Button In {form.btRiceviSveglie, form.btAggiornaSveglie, form.btAggiornaOrologio, form.btUscitaUSB}
+                window.Click(button)
+            Next
+            form.Tab1.SelectedTab = form.tabCF
+            window.Click(form.btAggiornaCF)
+            Assert.Equal(5, window.Messages.Where(Function(m) m = "Errore: La porta seriale " & Port & " Non può essere aperta!").Count)
+            Assert.Equal(10, window.Messages.Count)
+            Assert.True(form.btAggiornaCF.Enabled)
         End Using
     End Sub
 

@@ -28,6 +28,21 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub StartsOnAMachineWithNoSerialPort()
+        ' The program runs with a /dev of its own that holds none of the tty entries serial ports are
+        ' listed from; a failed start prints the error and ends it within a second or two.
+        Dim newDev As String = "mount -t tmpfs none /mnt && for d in null zero random urandom; do touch /mnt/$d && mount --bind /dev/$d /mnt/$d; done && mkdir /mnt/shm && mount --bind /dev/shm /mnt/shm && mount --move /mnt /dev && exec mono ""$0"""
+        Dim start As New ProcessStartInfo("unshare", "-m sh -c '" & newDev & "' " & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ClockPIC.exe"))
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Using program As Process = Process.Start(start)
+            Dim ended As Boolean = program.WaitForExit(5000)
+            If Not ended Then program.Kill()
+            Assert.False(ended, program.StandardOutput.ReadToEnd())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TimerShowsThePcClock()
         Using window As New Window()
             Dim form As frmClock = window.Form
