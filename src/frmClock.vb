@@ -454,11 +454,14 @@ Public Class frmClock
     ''' </summary>
     Private Sub btAggiornaOrologio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btAggiornaOrologio.Click
         Dim bu As Byte
+        Dim Adesso As Date = DateAndTime.Now
 
-        bu = DateAndTime.TimeOfDay.Second
-        ' The second sent is one ahead of the PC clock, and 59 wraps to 0.
+        bu = Adesso.Second
+        ' The second sent is one ahead of the PC clock, and 59 wraps to 0 with a carry into the
+        ' minute, hour and date, all taken from the same moment.
         If bu = 59 Then ' rallento di un secondo la ricezione dal PIC
             bu = 0
+            Adesso = Adesso.AddSeconds(1)
         Else
             bu = bu + 1
         End If
@@ -466,18 +469,18 @@ Public Class frmClock
         ' digit lands in its own nibble: second 45 becomes "&H45", which is 0x45 = 69. Minute,
         ' hour, day, month and year below are encoded the same way. The weekday is not.
         datiClock(0) = "&H" & bu
-        datiClock(1) = "&H" & DateAndTime.TimeOfDay.Minute
-        datiClock(2) = "&H" & DateAndTime.TimeOfDay.Hour
+        datiClock(1) = "&H" & Adesso.Minute
+        datiClock(2) = "&H" & Adesso.Hour
         ' .NET numbers Sunday as 0, so the clock receives 1 for Monday through 7 for Sunday.
-        If DateAndTime.Today.DayOfWeek = DayOfWeek.Sunday Then
+        If Adesso.DayOfWeek = DayOfWeek.Sunday Then
             datiClock(3) = 7
         Else
-            datiClock(3) = DateAndTime.Today.DayOfWeek
+            datiClock(3) = Adesso.DayOfWeek
         End If
-        datiClock(4) = "&H" & DateAndTime.Today.Day
-        datiClock(5) = "&H" & DateAndTime.Today.Month
+        datiClock(4) = "&H" & Adesso.Day
+        datiClock(5) = "&H" & Adesso.Month
         ' Only the last two digits of the year are sent: 2024 gives "24", encoded as &H24 = 36.
-        datiClock(6) = "&H" & Mid(DateAndTime.Today.Year, 3, 2)
+        datiClock(6) = "&H" & Mid(Adesso.Year, 3, 2)
         Try
             SerialPort1.Open()
         Catch ex As Exception
@@ -535,20 +538,23 @@ Public Class frmClock
             If OleDbcnn1.State <> ConnectionState.Open Then
                 OleDbcnn1.Open()
             End If
-            OleDbcms1.Connection = OleDbcnn1
-            ' Only Nome goes through a parameter. OLE DB parameters are positional, so any further
-            ' "?" needs its AddWithValue in the same order. Day, month and number must fit a Byte
-            ' (0 to 255). Flag is written as the CheckState value: 0, 1, or 2 if indeterminate.
-            OleDbcms1.CommandText = "UPDATE CF  " & _
-                    "SET Giorno=" & CByte(GiornoTextBox.Text) & ", Mese=" & CByte(MeseTextBox.Text) & _
-                    ", Anno=" & CLng(AnnoTextBox.Text) & ", Nome=?" & _
-                    ", Flag=" & FlagCheckBox.CheckState & " WHERE Progressivo=" & CByte(ProgressivoTextBox.Text)
-            OleDbcms1.Parameters.AddWithValue("Nome", NomeTextBox.Text)
+            Try
+                OleDbcms1.Connection = OleDbcnn1
+                ' Only Nome goes through a parameter. OLE DB parameters are positional, so any further
+                ' "?" needs its AddWithValue in the same order. Day, month and number must fit a Byte
+                ' (0 to 255). Flag is written as the CheckState value: 0, 1, or 2 if indeterminate.
+                OleDbcms1.CommandText = "UPDATE CF  " & _
+                        "SET Giorno=" & CByte(GiornoTextBox.Text) & ", Mese=" & CByte(MeseTextBox.Text) & _
+                        ", Anno=" & CLng(AnnoTextBox.Text) & ", Nome=?" & _
+                        ", Flag=" & FlagCheckBox.CheckState & " WHERE Progressivo=" & CByte(ProgressivoTextBox.Text)
+                OleDbcms1.Parameters.AddWithValue("Nome", NomeTextBox.Text)
 
-            OleDbcms1.ExecuteNonQuery()
-            ' Refresh only repaints the grid; the dataset is not refilled from the database here.
-            DataGridView1.Refresh()
-            OleDbcnn1.Close()
+                OleDbcms1.ExecuteNonQuery()
+                ' Refresh only repaints the grid; the dataset is not refilled from the database here.
+                DataGridView1.Refresh()
+            Finally
+                OleDbcnn1.Close()
+            End Try
         End If
     End Sub
 
@@ -601,7 +607,7 @@ Public Class frmClock
             MsgBox("Errore Trasmissione", vbCritical, "Invio Feste e Compleanni")
         End If
         ' Editing is locked for the whole upload because the loop writes into the bound record
-        ' fields. The controls are re-enabled only after the last record.
+        ' fields. The controls are re-enabled, and the port closed, when the loop ends or fails.
         btAggiornaRecord.Enabled = False
         btAggiornaCF.Enabled = False
         GiornoTextBox.Enabled = False
@@ -613,100 +619,102 @@ Public Class frmClock
         ' Exactly 255 records are sent, so the grid must hold at least 255 rows or the cell
         ' indexer throws. Before each record the clock sends "F". A different byte only shows a
         ' message, and the record is still sent.
-        For i = 0 To 254
-            bu = SerialPort1.ReadByte()
-            If bu <> AscW("F") Then
-                MsgBox("Errore Trasmissione", vbCritical, "Attesa Feste e Compleanni")
-            End If
-            DataGridView1.CurrentCell = DataGridView1(0, i)
-            ' datiSveglie is reused here for the six record bytes (number, day, month, year high,
-            ' year low, flag). After an upload its first six entries no longer hold alarm
-            ' settings. btAggiornaSveglie rebuilds the whole block from the controls before
-            ' sending.
-            datiSveglie(0) = DataGridView1(0, i).Value
-            DataGridView1.Refresh()
+        Try
+            For i = 0 To 254
+                bu = SerialPort1.ReadByte()
+                If bu <> AscW("F") Then
+                    MsgBox("Errore Trasmissione", vbCritical, "Attesa Feste e Compleanni")
+                End If
+                DataGridView1.CurrentCell = DataGridView1(0, i)
+                ' datiSveglie is reused here for the six record bytes (number, day, month, year high,
+                ' year low, flag). After an upload its first six entries no longer hold alarm
+                ' settings. btAggiornaSveglie rebuilds the whole block from the controls before
+                ' sending.
+                datiSveglie(0) = DataGridView1(0, i).Value
+                DataGridView1.Refresh()
 
-            DataGridView1.CurrentCell = DataGridView1(1, i)
-            datiSveglie(1) = DataGridView1(1, i).Value
+                DataGridView1.CurrentCell = DataGridView1(1, i)
+                datiSveglie(1) = DataGridView1(1, i).Value
 
-            DataGridView1.CurrentCell = DataGridView1(2, i)
-            datiSveglie(2) = DataGridView1(2, i).Value
+                DataGridView1.CurrentCell = DataGridView1(2, i)
+                datiSveglie(2) = DataGridView1(2, i).Value
 
-            DataGridView1.CurrentCell = DataGridView1(3, i)
-            If DataGridView1(3, i).Value = 0 Then
-                datiSveglie(3) = 0
-                datiSveglie(4) = 0
-            Else
-                ' The year is split through its hex text. For 1985 the text is "7C1", so byte 3 =
-                ' 7 and byte 4 = &HC1 = 193, and 7 * 256 + 193 = 1985. This holds only when the
-                ' hex form has three digits and the first one is 0-9, that is, years 256 to 2559.
-                strAnno = Hex(DataGridView1(3, i).Value)
-                datiSveglie(3) = Mid(strAnno, 1, 1)
-                datiSveglie(4) = "&H" & Mid(strAnno, 2, 2)
-            End If
-
-            DataGridView1.CurrentCell = DataGridView1(5, i)
-            If DataGridView1(5, i).Value = 0 Then
-                datiSveglie(5) = 0
-            Else
-                datiSveglie(5) = 1
-            End If
-            DataGridView1.CurrentCell = DataGridView1(4, i)
-            str = DataGridView1(4, i).Value
-            ' The loop runs on the UI thread and blocks repainting, so each field is refreshed by
-            ' hand to show the record being sent.
-            NomeTextBox.Text = str
-            NomeTextBox.Refresh()
-            ProgressivoTextBox.Text = datiSveglie(0)
-            ProgressivoTextBox.Refresh()
-            GiornoTextBox.Text = datiSveglie(1)
-            GiornoTextBox.Refresh()
-            MeseTextBox.Text = datiSveglie(2)
-            MeseTextBox.Refresh()
-            AnnoTextBox.Text = datiSveglie(3) * 256 + datiSveglie(4)
-            AnnoTextBox.Refresh()
-            FlagCheckBox.Checked = datiSveglie(5)
-            FlagCheckBox.Refresh()
-
-            ' Each name is sent as exactly 20 bytes, padded with spaces, and bu is reused as the
-            ' character index. A character whose code is above 255 does not fit in a Byte, and the
-            ' conversion throws.
-            For bu = 0 To 19
-                If Mid(str, bu + 1, 1) = "" Then
-                    DatiNome(bu) = AscW(" ")
+                DataGridView1.CurrentCell = DataGridView1(3, i)
+                If DataGridView1(3, i).Value = 0 Then
+                    datiSveglie(3) = 0
+                    datiSveglie(4) = 0
                 Else
-                    DatiNome(bu) = AscW(Mid(str, bu + 1, 1))
+                    ' The year is split through its hex text. For 1985 the text is "7C1", so byte 3 =
+                    ' 7 and byte 4 = &HC1 = 193, and 7 * 256 + 193 = 1985. This holds only when the
+                    ' hex form has three digits and the first one is 0-9, that is, years 256 to 2559.
+                    strAnno = Hex(DataGridView1(3, i).Value)
+                    datiSveglie(3) = Mid(strAnno, 1, 1)
+                    datiSveglie(4) = "&H" & Mid(strAnno, 2, 2)
                 End If
-            Next bu
 
-            ' ------------------------< invio versi il PIC>------------------------
-
-            For k = 0 To 5
-                ' Every byte is echoed back by the clock and compared. A mismatch shows a message
-                ' and the transfer goes on.
-                SerialPort1.Write(datiSveglie, k, 1)
-                bu = CByte(SerialPort1.ReadByte())
-                If datiSveglie(k) <> bu Then
-                    MsgBox("Errore Trasmissione" & vbCrLf & "Valore trasmesso: " & datiSveglie(k) & vbCrLf & "Valore ricevuto: " & bu, vbCritical, "Trasmissione dati binari")
+                DataGridView1.CurrentCell = DataGridView1(5, i)
+                If DataGridView1(5, i).Value = 0 Then
+                    datiSveglie(5) = 0
+                Else
+                    datiSveglie(5) = 1
                 End If
-            Next k
-            For k = 0 To 19
-                SerialPort1.Write(DatiNome, k, 1)
-                bu = CByte(SerialPort1.ReadByte)
-                If DatiNome(k) <> CStr(bu) Then
-                    MsgBox("Errore Trasmissione" & vbCrLf & " Stringa da trasmettere" & vbCrLf & "Valore trasmesso: " & DatiNome(k) & vbCrLf & "Valore ricevuto: " & bu, vbCritical, "Trasmissione Nome")
-                End If
-            Next k
-        Next i
+                DataGridView1.CurrentCell = DataGridView1(4, i)
+                str = DataGridView1(4, i).Value
+                ' The loop runs on the UI thread and blocks repainting, so each field is refreshed by
+                ' hand to show the record being sent.
+                NomeTextBox.Text = str
+                NomeTextBox.Refresh()
+                ProgressivoTextBox.Text = datiSveglie(0)
+                ProgressivoTextBox.Refresh()
+                GiornoTextBox.Text = datiSveglie(1)
+                GiornoTextBox.Refresh()
+                MeseTextBox.Text = datiSveglie(2)
+                MeseTextBox.Refresh()
+                AnnoTextBox.Text = datiSveglie(3) * 256 + datiSveglie(4)
+                AnnoTextBox.Refresh()
+                FlagCheckBox.Checked = datiSveglie(5)
+                FlagCheckBox.Refresh()
 
-        SerialPort1.Close()
-        btAggiornaRecord.Enabled = True
-        btAggiornaCF.Enabled = True
-        GiornoTextBox.Enabled = True
-        MeseTextBox.Enabled = True
-        AnnoTextBox.Enabled = True
-        NomeTextBox.Enabled = True
-        FlagCheckBox.Enabled = True
+                ' Each name is sent as exactly 20 bytes, padded with spaces, and bu is reused as the
+                ' character index. A character whose code is above 255 does not fit in a Byte, and the
+                ' conversion throws.
+                For bu = 0 To 19
+                    If Mid(str, bu + 1, 1) = "" Then
+                        DatiNome(bu) = AscW(" ")
+                    Else
+                        DatiNome(bu) = AscW(Mid(str, bu + 1, 1))
+                    End If
+                Next bu
+
+                ' ------------------------< invio versi il PIC>------------------------
+
+                For k = 0 To 5
+                    ' Every byte is echoed back by the clock and compared. A mismatch shows a message
+                    ' and the transfer goes on.
+                    SerialPort1.Write(datiSveglie, k, 1)
+                    bu = CByte(SerialPort1.ReadByte())
+                    If datiSveglie(k) <> bu Then
+                        MsgBox("Errore Trasmissione" & vbCrLf & "Valore trasmesso: " & datiSveglie(k) & vbCrLf & "Valore ricevuto: " & bu, vbCritical, "Trasmissione dati binari")
+                    End If
+                Next k
+                For k = 0 To 19
+                    SerialPort1.Write(DatiNome, k, 1)
+                    bu = CByte(SerialPort1.ReadByte)
+                    If DatiNome(k) <> CStr(bu) Then
+                        MsgBox("Errore Trasmissione" & vbCrLf & " Stringa da trasmettere" & vbCrLf & "Valore trasmesso: " & DatiNome(k) & vbCrLf & "Valore ricevuto: " & bu, vbCritical, "Trasmissione Nome")
+                    End If
+                Next k
+            Next i
+        Finally
+            SerialPort1.Close()
+            btAggiornaRecord.Enabled = True
+            btAggiornaCF.Enabled = True
+            GiornoTextBox.Enabled = True
+            MeseTextBox.Enabled = True
+            AnnoTextBox.Enabled = True
+            NomeTextBox.Enabled = True
+            FlagCheckBox.Enabled = True
+        End Try
         MsgBox("Trasmissione completata correttamente.", vbInformation, "Trasmissione USB")
     End Sub
 
