@@ -130,7 +130,7 @@ Public Class frmClock
             cbPortName.Items.Add(NomePorta)
             SerialePortName = NomePorta
         Next
-        indexCom = cbPortName.FindString(NomePorta)
+        indexCom = cbPortName.FindStringExact(NomePorta)
         cbPortName.SelectedIndex = indexCom
 
         With SerialPort1
