@@ -292,9 +292,8 @@ Public Class frmClock
                 Exit Sub
             End If
         Finally
-            ' -1 is SerialPort.InfiniteTimeout, so the data reads that follow block until the
-            ' clock answers.
-            SerialPort1.ReadTimeout = -1
+            ' The data reads that follow block until the clock answers.
+            SerialPort1.ReadTimeout = SerialPort.InfiniteTimeout
         End Try
 
         If bu <> AscW("S") Then
@@ -389,7 +388,7 @@ Public Class frmClock
                 Exit Sub
             End If
         Finally
-            SerialPort1.ReadTimeout = -1
+            SerialPort1.ReadTimeout = SerialPort.InfiniteTimeout
         End Try
 
         If bu <> AscW("W") Then
@@ -436,7 +435,7 @@ Public Class frmClock
                 Exit Sub
             End If
         Finally
-            SerialPort1.ReadTimeout = -1
+            SerialPort1.ReadTimeout = SerialPort.InfiniteTimeout
         End Try
 
         If bu <> AscW("Q") Then
@@ -505,7 +504,7 @@ Public Class frmClock
                 Exit Sub
             End If
         Finally
-            SerialPort1.ReadTimeout = -1
+            SerialPort1.ReadTimeout = SerialPort.InfiniteTimeout
         End Try
 
         If bu1 <> AscW("O") Then
@@ -600,7 +599,7 @@ Public Class frmClock
                 Exit Sub
             End If
         Finally
-            SerialPort1.ReadTimeout = -1
+            SerialPort1.ReadTimeout = SerialPort.InfiniteTimeout
         End Try
 
         If bu <> AscW("F") Then
