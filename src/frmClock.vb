@@ -699,7 +699,7 @@ Public Class frmClock
                 For k = 0 To 19
                     SerialPort1.Write(DatiNome, k, 1)
                     bu = CByte(SerialPort1.ReadByte)
-                    If DatiNome(k) <> CStr(bu) Then
+                    If DatiNome(k) <> bu Then
                         MsgBox("Errore Trasmissione" & vbCrLf & " Stringa da trasmettere" & vbCrLf & "Valore trasmesso: " & DatiNome(k) & vbCrLf & "Valore ricevuto: " & bu, vbCritical, "Trasmissione Nome")
                     End If
                 Next k
