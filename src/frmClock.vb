@@ -10,7 +10,6 @@ Public Class frmClock
     Dim datiSveglie(15) As Byte
     Dim indexCom As Integer
     Dim SerialePortName As String
-    Dim offset, count As Integer
 
     Private Sub CaricaDatario()
         ' Values below 10 get a leading zero so the time and day fields show two digits. The year
